@@ -35,9 +35,8 @@ Module BG_Einlesen
 
         node0 = treepath.Nodes.Add(swmodel.GetTitle)    'TreeNode 0 //Hauptteil mit allen SubNodes
 
-        ' component still holds whatever the previous scan left in this module field. It is
-        ' Nothing on the first call.
-        Form1._BG_Struktur.addartnr(component, swmodel, node0)
+        ' The root article is read from swmodel itself, with no component.
+        Form1._BG_Struktur.addartnr(Nothing, swmodel, node0)
         While feature IsNot Nothing
             getype01 = feature.gettypename2
             If getype01 = "Reference" Then ' RefNode "Feature : Reference"

@@ -65,9 +65,9 @@ Partial Class _BG_Struktur
             row.Item("Gewicht") = 0.0
             match = cpm.Get4("Werkstoff", False, val_name, val_)
             row.Item("Material") = val_
-            match = cpm.Get4("Number", False, val_name, val_)
+            match = cpm.Get4(c_Oberflächenbehandlung, False, val_name, val_)
             row.Item("Oberflächenbehandlung") = val_
-            match = cpm.Get4("Number", False, val_name, val_)
+            match = cpm.Get4(c_Version, False, val_name, val_)
             row.Item("Version") = val_
             match = cpm.Get4("Datum", False, val_name, val_)
             If val_ = "" Then
@@ -210,9 +210,9 @@ Partial Class _BG_Struktur
             row.Item("Gewicht") = 0.0
             match = cpm.Get4("Werkstoff", False, val_name, val_)
             row.Item("Material") = val_
-            match = cpm.Get4("Number", False, val_name, val_)
+            match = cpm.Get4(c_Oberflächenbehandlung, False, val_name, val_)
             row.Item("Oberflächenbehandlung") = val_
-            match = cpm.Get4("Number", False, val_name, val_)
+            match = cpm.Get4(c_Version, False, val_name, val_)
             row.Item("Version") = val_
             match = cpm.Get4("Datum", False, val_name, val_)
             If val_ = "" Then

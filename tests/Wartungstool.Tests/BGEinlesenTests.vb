@@ -1,0 +1,54 @@
+<Collection("SolidWorks")>
+Public Class BGEinlesenTests
+
+    <Fact>
+    Sub Durchsuchen_liest_Baum_Liste_Artikel_und_Stuecklistentabellen()
+        Dim form = AnlageDurchsuchen()
+
+        Dim wurzel = form.TreeView1.Nodes(0)
+        Assert.Equal("1000", wurzel.Text)
+        Assert.Equal(Color.Green, wurzel.BackColor)
+        Assert.Equal({"1200", "1001", "1002", "1002", "5001", "Deckel-1", "LocalLPattern", "1100"},
+                     wurzel.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+        Assert.Equal(Color.Goldenrod, wurzel.Nodes(0).BackColor)
+        Assert.Equal({"1201", "1201"}, wurzel.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+        Assert.Equal({"5001", "5001"}, wurzel.Nodes(6).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+        Assert.Equal(Color.Green, wurzel.Nodes(7).BackColor)
+        Assert.Equal({"5100", "5002", "1101"}, wurzel.Nodes(7).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+
+        Assert.Equal(12, form.ListView1.Items.Count)
+        Assert.Equal("C:\PDM\Gestell\Gestell.sldasm", form.ListView1.Items(0).Text)
+
+        Dim artikel = form._BG_Struktur.Artikel
+        ' The suppressed Deckel (1003) is left out.
+        Assert.Equal({1000, 1200, 1201, 1001, 1002, 5001, 1100, 5100, 5002, 1101}, artikel.Select(Function(r) r.PDMID))
+        Dim gestell = artikel.Single(Function(r) r.PDMID = 1200)
+        Assert.True(gestell.Konstruktive_BG)
+        Assert.False(gestell.Zeichnung)
+        Dim schraube = artikel.Single(Function(r) r.PDMID = 5001)
+        Assert.True(schraube.Kaufteil)
+        Assert.Equal("Schrauben", schraube.Hauptkategorie)
+        Assert.Equal("M6", schraube.Unterkategorie)
+        Assert.False(artikel.Single(Function(r) r.PDMID = 1002).Kaufteil)
+        ' Two bought-in parts in Schrauben\M6 give one pair.
+        Assert.Equal({"Schrauben/M6", "Motoren/Getriebemotoren"}, form._BG_Struktur.Typ.Select(Function(r) r.Hauptkategorie & "/" & r.Unterkategorie))
+
+        ' A parts-list table for each assembly that hides its children, none for the constructive one.
+        Assert.NotNull(form._BG_Struktur.Tables("1000"))
+        Assert.NotNull(form._BG_Struktur.Tables("1100"))
+        Assert.Null(form._BG_Struktur.Tables("1200"))
+        Assert.Equal("5", form.Label5.Text)
+    End Sub
+
+    <Fact>
+    Sub Zweiter_Durchsuchen_liest_seine_eigene_Wurzel()
+        AnlageDurchsuchen()
+        Dim form = LeeresForm1()
+        Öffnen("C:\PDM\Antrieb\Antrieb.sldasm")
+
+        BG_Einlesen.BGdurchsuchen()
+
+        Assert.Equal("1100", form.TreeView1.Nodes(0).Text)
+        Assert.Equal({1100, 5100, 5002, 1101}, form._BG_Struktur.Artikel.Select(Function(r) r.PDMID))
+    End Sub
+End Class
