@@ -51,4 +51,30 @@ Public Class BGEinlesenTests
         Assert.Equal("1100", form.TreeView1.Nodes(0).Text)
         Assert.Equal({1100, 5100, 5002, 1101}, form._BG_Struktur.Artikel.Select(Function(r) r.PDMID))
     End Sub
+
+    <Fact>
+    Sub Artikel_ohne_PDMID_bekommt_die_naechste_Zaehlernummer()
+        Dim form = LeeresForm1()
+        Directory.CreateDirectory("Regeln")
+        File.WriteAllText("Regeln/OhneNummer.sldprt", "<Modell />")
+        form._BG_Struktur.zähler = 41
+
+        form._BG_Struktur.addartnr(Nothing, Öffnen("C:\Regeln\OhneNummer.sldprt"), New TreeNode())
+
+        Assert.Equal(42, form._BG_Struktur.Artikel(0).PDMID)
+    End Sub
+
+    <Fact>
+    Sub Gekaufte_Baugruppe_bekommt_keine_Stueckliste()
+        Dim form = LeeresForm1()
+        Directory.CreateDirectory("PDM/Kaufteile/Motoren/Servo")
+        File.WriteAllText("PDM/Kaufteile/Motoren/Servo/Servo.sldasm", "<Modell><Eigenschaft Name=""PDMID"" Wert=""5900"" /></Modell>")
+        Dim knoten As New TreeNode()
+
+        form._BG_Struktur.addartnr(Nothing, Öffnen("C:\PDM\Kaufteile\Motoren\Servo\Servo.sldasm"), knoten)
+
+        Assert.Equal(Color.Green, knoten.BackColor)
+        Assert.True(form._BG_Struktur.Artikel(0).Kaufteil)
+        Assert.Null(form._BG_Struktur.Tables("5900"))
+    End Sub
 End Class
