@@ -13,7 +13,7 @@ Namespace SldWorks
         Private Shared ReadOnly Geöffnet As New List(Of ModelDoc2)
         Private Shared ReadOnly Ganzzahlen As New Dictionary(Of Integer, Integer)
         Private Shared ReadOnly Schalter As New Dictionary(Of Integer, Boolean)
-        Public Property Visible As Boolean = True
+        Public Property Visible As Boolean
         Public Property UserControlBackground As Boolean
 
         ' Started as SLDWORKS 'C:\...\X.sldasm', SolidWorks shows that document first.
