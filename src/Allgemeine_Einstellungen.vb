@@ -64,15 +64,17 @@ Module Allgemeine_Einstellungen
         registryKey.SetValue("SWPAROL", swapp.GetUserPreferenceIntegerValue(swPerformanceAssemRebuildOnLoad))
         registryKey.SetValue("SWCFODLC", swapp.GetUserPreferenceIntegerValue(swCheckForOutOfDateLightweightComponents))
 
+        registryKey.Close()
 
     End Sub
 
 
     ''' <summary>
-    ''' Uses the swapp set by an earlier call and does not create its own. If nothing was saved,
-    ''' GetValue returns Nothing for each name.
+    ''' Also after a restart of the program, when the saved values are all that is left. If
+    ''' nothing was saved, GetValue returns Nothing for each name.
     ''' </summary>
     Public Sub Einstellungzurücksetzen()
+        swapp = CreateObject("SldWorks.Application")
         Dim registryKey As RegistryKey
         registryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\DrateTor\")
         boolstatus = swapp.SetUserPreferenceIntegerValue(swResolveLightweight, registryKey.GetValue("SWRL"))
@@ -86,5 +88,6 @@ Module Allgemeine_Einstellungen
 
         swapp.SetUserPreferenceToggle(swSaveNewComponentsToExternalFile, registryKey.GetValue("SWSNCTEF"))
 
+        registryKey.Close()
     End Sub
 End Module

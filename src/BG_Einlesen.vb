@@ -11,6 +11,7 @@ Module BG_Einlesen
         Fensterminimiren()
         swapp = CreateObject("SldWorks.Application")
         part = swapp.ActiveDoc
+        If part Is Nothing Then Exit Sub
         feature = part.FirstFeature
         swmodel = swapp.activedoc
         Dim swModelpath As String
@@ -23,6 +24,7 @@ Module BG_Einlesen
         stckl_Enleisen.BGschließen(swmodel.GetTitle)
         System.Threading.Thread.Sleep(1000) 'Zeit in der die Datei früher noch geschlossen wird
         swmodel = stckl_Enleisen.BGöffnen(swModelpath, y1)
+        If swmodel Is Nothing Then Exit Sub
 
         ' part and feature are fetched again because the earlier references belong to the document
         ' that was just closed.
@@ -101,7 +103,7 @@ Module BG_Einlesen
     End Sub
     ''' <summary>
     ''' This walks one reference level and recurses into each type 2 component. Any exception
-    ''' silently ends this level, but nodes already added stay in the tree.
+    ''' ends this level with a red "Fehlerhafte Referenz" node; nodes already added stay in the tree.
     ''' </summary>
     Private Sub suchen01a(ByVal subfeature As Object, ByVal tn1 As TreeNode, ByVal tn2 As TreeNode) ' Sucht in einem Verweis-Teil nach weiteren Verweisen und vergibt Nodes
         Dim node4, node7 As TreeNode
@@ -153,7 +155,9 @@ Module BG_Einlesen
                 subfeature = subfeature.getnextfeature
             End While
         Catch ex As Exception
-
+            Dim node8 As TreeNode
+            node8 = tn1.Nodes.Add("Fehlerhafte Referenz")
+            node8.ForeColor = Color.Red
         End Try
     End Sub
     ''' <summary>

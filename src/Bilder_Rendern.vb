@@ -69,17 +69,17 @@ Module Bilder_Rendern
                     Form1.VerbindungSW()
                     swApp = CreateObject("SldWorks.Application")
                     swModel = swApp.ActiveDoc
-                    ' A document must be active here, because its title is read before it is
-                    ' closed.
-                    stckl_Enleisen.BGschließen(swModel.GetTitle())
+                    ' The active document, if any, is closed before the article is opened.
+                    If swModel IsNot Nothing Then stckl_Enleisen.BGschließen(swModel.GetTitle())
 
                     ' Only the exact lowercase values "sldprt" and "sldasm" open a file. Any other
-                    ' value opens nothing, and the renders go to whichever document is active.
+                    ' value opens nothing, and the renders go to whichever document is active. An
+                    ' article whose file does not open is not rendered.
                     Select Case CStr(.Item("DateiTyp"))
                         Case "sldprt"
-                            stckl_Enleisen.BGöffnen(.Item("Dateipfad"), 1)
+                            If stckl_Enleisen.BGöffnen(.Item("Dateipfad"), 1) Is Nothing Then Continue For
                         Case "sldasm"
-                            stckl_Enleisen.BGöffnen(.Item("Dateipfad"), 2)
+                            If stckl_Enleisen.BGöffnen(.Item("Dateipfad"), 2) Is Nothing Then Continue For
 
                     End Select
                     Fensterminimiren()

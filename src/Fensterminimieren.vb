@@ -17,11 +17,12 @@ Module Fensterminimieren
     '''' elektrisches Minimieren
     Public Sub Fensterminimiren()
 
-        ' If no SLDWORKS process is running, pro(0) throws. With several instances, only the first
-        ' one found is hidden.
+        ' If no SLDWORKS process is running, there is no window to hide. With several instances,
+        ' only the first one found is hidden.
         Dim pro() As Process
         Dim zeiger As System.IntPtr
         pro = Process.GetProcessesByName("SLDWORKS")
+        If pro.Length = 0 Then Exit Sub
         zeiger = pro(0).MainWindowHandle
         ' SW_HIDE hides the window completely rather than minimizing it.
         ShowWindow(zeiger, SW_HIDE)

@@ -10,9 +10,9 @@ Module Linienstärken
 
         swModel = swApp.ActiveDoc
 
-        ' ActiveDoc is Nothing when no document is open, and this comparison then throws; other
+        ' ActiveDoc is Nothing when no document is open, and nothing is changed then; other
         ' document types are left unchanged.
-        If swModel.GetType() = "3" Then
+        If swModel IsNot Nothing AndAlso swModel.GetType() = "3" Then
 
             swModelDocExt = swModel.Extension
             ' The same value 0.0008 goes to each preference id from 48 to 55.

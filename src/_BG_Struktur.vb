@@ -316,13 +316,12 @@ Partial Class _BG_Struktur
         If filepath Like Form1.c_Kaufteilpfad & "*" Then
             Dim pfad As String = filepath.Replace(Form1.c_Kaufteilpfad, "")
 
-            Dim temp() As String = pfad.Split("\")
+            ' The trailing "\" gives a file directly below the prefix an empty Unterkategorie.
+            Dim temp() As String = (pfad & "\").Split("\")
 
             ' With an empty Typ table there is nothing to match, so the pair is added directly.
             If tbl.Rows.Count - 1 < 0 Then
 
-                ' The file must lie at least one folder below the prefix, otherwise temp(1) is out
-                ' of range.
                 tbl.Rows.Add(temp(0).ToString, temp(1).ToString)
             Else
 
@@ -380,7 +379,7 @@ Partial Class _BG_Struktur
         If filepath Like Form1.c_Kaufteilpfad & "*" Then
             Dim pfad As String = filepath.Replace(Form1.c_Kaufteilpfad, "")
 
-            Dim temp() As String = pfad.Split("\")
+            Dim temp() As String = (pfad & "\").Split("\")
 
             Return temp(1)
         End If

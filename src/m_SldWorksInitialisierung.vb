@@ -12,11 +12,10 @@ Public Class m_SldWorksInitialisierung
                 SwApp = GetObject(Class:="SldWorks.Application")
             Catch ece As Exception
             End Try
-            ' Neither case matches "nichts", so SwApp.Visible on Nothing throws and the handler
-            ' returns False.
+            ' With no running instance, the message is shown and False returned.
             If (SwApp Is Nothing) Then
 
-                eingabe = "nichts"
+                eingabe = "2"
                 System.Windows.Forms.MessageBox.Show("Starten Sie SolidWorks", "SolidWorks Starten", System.Windows.Forms.MessageBoxButtons.OK)
 
                 Select Case eingabe

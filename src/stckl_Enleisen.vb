@@ -30,12 +30,13 @@ Module stckl_Enleisen
             If rowart("DateiTyp") = "sldasm" And rowart("Kaufteil") = False And rowart("Konstruktive_BG") = False Then
 
                 Form1.VerbindungSW()
+                swApp = CreateObject("SldWorks.Application")
 
                 swmodel = swApp.ActiveDoc
-                ' fillbom reads ActiveDoc, so the current document is closed first and the
-                ' assembly opened here must become the active one.
-                BGschließen(swmodel.GetTitle())
-                BGöffnen(rowart("Dateipfad"), 2)
+                ' fillbom reads ActiveDoc, so the current document, if any, is closed first and the
+                ' assembly opened here must become the active one; one that does not open is skipped.
+                If swmodel IsNot Nothing Then BGschließen(swmodel.GetTitle())
+                If BGöffnen(rowart("Dateipfad"), 2) Is Nothing Then Continue For
 
                 ' There is one table per assembly, named by its PDMID; if none exists, Nothing is
                 ' passed on.
@@ -67,8 +68,7 @@ Module stckl_Enleisen
         End Try
     End Sub
     ''' <summary>
-    ''' Returns the opened document, or Nothing when opening throws, since the result is never
-    ''' assigned on that path.
+    ''' Returns the opened document, or Nothing, listed in red in ListView1, when it does not open.
     ''' </summary>
     Public Function BGöffnen(ByVal modname As String, ByVal typenr As Integer)
         Dim lerror As Integer
@@ -84,8 +84,8 @@ Module stckl_Enleisen
 
         Catch ex As Exception
 
-            Exit Function
         End Try
+        If BGöffnen Is Nothing Then Form1.ListView1.Items.Add("Nicht geöffnet: " & modname).ForeColor = Color.Red
     End Function
 
 
@@ -112,16 +112,19 @@ Module stckl_Enleisen
 
                     y = component.Getpathname
                     y2 = component.name2
-                    ' y1 is the type of swmodel, not of the component, and swmodel changes as
-                    ' pattern and mirror entries are handled.
-                    y1 = swmodel.GetType()
+                    ' y1 is the component's type (1 part, 2 assembly), read from its file ending,
+                    ' since a suppressed component has no model.
+                    y1 = IIf(LCase(y) Like "*.sldasm", "2", "1")
                     Select Case y1
                         Case "1"
                             Form1._BG_Struktur.fillbom(component, swmodel, stckltable)
                         Case "2"
                             Form1._BG_Struktur.fillbom(component, swmodel, stckltable)
-                            d = component.firstfeature
-                            suchen01a(d, stckltable)
+                            swmodel = component.getmodeldoc
+                            If swmodel.ConfigurationManager.ActiveConfiguration.ShowChildComponentsInBOM = True Then
+                                d = component.firstfeature
+                                suchen01a(d, stckltable)
+                            End If
                     End Select
 
                 Case Else
@@ -139,29 +142,18 @@ Module stckl_Enleisen
                             Case Else
 
                                 y = feature.gettypename2
-                                ' Pattern and mirror entries add component, the one from the last
-                                ' Reference feature seen, possibly from an earlier assembly since
-                                ' the field persists.
-                                Form1._BG_Struktur.fillbom(component, swmodel, stckltable)
-                                swmodel = component.getmodeldoc
-                                ' Children are walked only when the active configuration shows
-                                ' them in the bill of materials.
-                                If swmodel.ConfigurationManager.ActiveConfiguration.ShowChildComponentsInBOM = True Then
-                                    d = component.firstfeature
-                                    suchen02(d, stckltable)
-                                End If
+                                ' Pattern and mirror entries list their instances, the
+                                ' subfeatures of the pattern.
+                                d = feature.getfirstsubfeature
+                                suchen02(d, stckltable)
 
                         End Select
 
                     ElseIf getype01 = "MirrorCompFeat" Then
 
                         y = feature.gettypename2
-                        Form1._BG_Struktur.fillbom(component, swmodel, stckltable)
-                        swmodel = component.getmodeldoc
-                        If swmodel.ConfigurationManager.ActiveConfiguration.ShowChildComponentsInBOM = True Then
-                            d = component.firstfeature
-                            suchen02(d, stckltable)
-                        End If
+                        d = feature.getfirstsubfeature
+                        suchen02(d, stckltable)
 
                     End If
 
@@ -172,8 +164,8 @@ Module stckl_Enleisen
     End Sub
 
     Private Sub suchen01a(ByVal subfeature As Object, ByVal stckltable As DataTable)
-        ' Any error ends this level's walk silently; the caller then continues with its next
-        ' feature.
+        ' Any error ends this level's walk with a red "Fehlerhafte Referenz" in ListView1; the
+        ' caller then continues with its next feature.
         Try
             Dim a As Object
             Dim adocname As String = Nothing
@@ -192,7 +184,7 @@ Module stckl_Enleisen
 
                         y = component.Getpathname
                         y2 = component.name2
-                        y1 = swmodel.GetType()
+                        y1 = IIf(LCase(y) Like "*.sldasm", "2", "1")
 
                         ' Each component path is listed and the form repainted so progress shows
                         ' during long walks.
@@ -227,24 +219,16 @@ Module stckl_Enleisen
                                 Case Else
 
                                     y = feature.gettypename2
-                                    Form1._BG_Struktur.fillbom(component, swmodel, stckltable)
-                                    swmodel = component.getmodeldoc
-                                    If swmodel.ConfigurationManager.ActiveConfiguration.ShowChildComponentsInBOM = True Then
-                                        a = component.firstfeature
-                                        suchen02(a, stckltable)
-                                    End If
+                                    a = subfeature.getfirstsubfeature
+                                    suchen02(a, stckltable)
 
                             End Select
 
                         ElseIf getype01 = "MirrorCompFeat" Then
 
                             y = feature.gettypename2
-                            Form1._BG_Struktur.fillbom(component, swmodel, stckltable)
-                            swmodel = component.getmodeldoc
-                            If swmodel.ConfigurationManager.ActiveConfiguration.ShowChildComponentsInBOM = True Then
-                                a = component.firstfeature
-                                suchen02(a, stckltable)
-                            End If
+                            a = subfeature.getfirstsubfeature
+                            suchen02(a, stckltable)
 
                         End If
 
@@ -253,7 +237,7 @@ Module stckl_Enleisen
 
             Loop
         Catch ex As Exception
-
+            Form1.ListView1.Items.Add("Fehlerhafte Referenz").ForeColor = Color.Red
         End Try
     End Sub
     Private Sub suchen02(ByVal subfeature As Object, ByVal stckltable As DataTable)
@@ -272,26 +256,26 @@ Module stckl_Enleisen
 
                     Case "ReferencePattern"
 
-                        ' The inner handler lets one failing pattern entry be skipped without
-                        ' ending the walk.
+                        ' The inner handler lets one failing pattern entry be skipped, shown in
+                        ' red in ListView1, without ending the walk.
                         Try
                             component = subfeature.GetSpecificFeature2
 
                             y = component.Getpathname
 
                             y2 = component.name2
-                            y1 = swmodel.GetType()
+                            y1 = IIf(LCase(y) Like "*.sldasm", "2", "1")
                             refconfig = component.ReferencedConfiguration
 
                             Form1._BG_Struktur.fillbom(component, swmodel, stckltable)
 
 
-                            If y1 = 2 Then
+                            If y1 = 2 AndAlso component.getmodeldoc.ConfigurationManager.ActiveConfiguration.ShowChildComponentsInBOM = True Then
                                 a = component.firstfeature
-                                Form1._BG_Struktur.fillbom(component, swmodel, stckltable)
+                                suchen01a(a, stckltable)
                             End If
                         Catch ex As Exception
-
+                            Form1.ListView1.Items.Add("Fehlerhafte Referenz").ForeColor = Color.Red
                         End Try
 
 

@@ -1,5 +1,10 @@
 <Collection("SolidWorks")>
 Public Class BGEinlesenTests
+    Private ReadOnly SolidWorks As SolidWorksLäuft
+
+    Sub New(solidWorks As SolidWorksLäuft)
+        Me.SolidWorks = solidWorks
+    End Sub
 
     <Fact>
     Sub Durchsuchen_liest_Baum_Liste_Artikel_und_Stuecklistentabellen()
@@ -53,6 +58,20 @@ Public Class BGEinlesenTests
     End Sub
 
     <Fact>
+    Sub Durchsuchen_ohne_SolidWorks_Fenster_zum_Ausblenden()
+        Dim form = LeeresForm1()
+        Öffnen("C:\PDM\Antrieb\Antrieb.sldasm")
+        SolidWorks.Beenden()
+        Try
+            BG_Einlesen.BGdurchsuchen()
+        Finally
+            SolidWorks.Starten()
+        End Try
+
+        Assert.Equal("1100", form.TreeView1.Nodes(0).Text)
+    End Sub
+
+    <Fact>
     Sub Artikel_ohne_PDMID_bekommt_die_naechste_Zaehlernummer()
         Dim form = LeeresForm1()
         Directory.CreateDirectory("Regeln")
@@ -76,5 +95,16 @@ Public Class BGEinlesenTests
         Assert.Equal(Color.Green, knoten.BackColor)
         Assert.True(form._BG_Struktur.Artikel(0).Kaufteil)
         Assert.Null(form._BG_Struktur.Tables("5900"))
+    End Sub
+
+    <Fact>
+    Sub Kaufteil_direkt_im_Kaufteilordner_hat_keine_Unterkategorie()
+        Dim form = LeeresForm1()
+        File.WriteAllText("PDM/Kaufteile/Direkt.sldprt", "<Modell><Eigenschaft Name=""PDMID"" Wert=""5950"" /></Modell>")
+
+        form._BG_Struktur.addartnr(Nothing, Öffnen("C:\PDM\Kaufteile\Direkt.sldprt"), New TreeNode())
+
+        Assert.True(form._BG_Struktur.Artikel(0).Kaufteil)
+        Assert.Equal("", form._BG_Struktur.Artikel(0).Unterkategorie)
     End Sub
 End Class

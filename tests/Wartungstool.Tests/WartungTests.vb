@@ -30,6 +30,28 @@ Public Class WartungTests
     End Sub
 
     <Fact>
+    Sub Auftraege_ohne_offenes_Dokument()
+        Dim form = AnlageDurchsuchen()
+
+        AlleSchließen()
+        Linienstärken.changelinethickness()
+
+        stckl_Enleisen.stckleinlesen_01()
+        Assert.Equal(6, form._BG_Struktur.Tables("1000").Rows.Count)
+
+        AlleSchließen()
+        If Directory.Exists("Ohnedokument") Then Directory.Delete("Ohnedokument", True)
+        form.TextBox4.Text = "C:\Ohnedokument\"
+        Bilder_Rendern.renderparts()
+        Assert.True(File.Exists("Ohnedokument/1000_01.png"))
+
+        AlleSchließen()
+        LeeresForm1()
+        BG_Einlesen.BGdurchsuchen()
+        Assert.Equal(0, form.TreeView1.Nodes.Count)
+    End Sub
+
+    <Fact>
     Sub Einstellungen_werden_gesichert_geaendert_und_zurueckgesetzt()
         Dim solidWorks As New SldWorks.SldWorks()
         Dim ganzzahlen = {swUserPreferenceIntegerValue_e.swResolveLightweight, swUserPreferenceIntegerValue_e.swPerformanceAssemRebuildOnLoad, swUserPreferenceIntegerValue_e.swCheckForOutOfDateLightweightComponents}
@@ -47,6 +69,8 @@ Public Class WartungTests
         Allgemeine_Einstellungen.Einstellungenänder()
         Assert.Equal($"1 {CInt(swPromptAlwaysNever_e.swResponseAlways)} 2 0 -1 0 -1", Stand())
 
+        ' Also after a restart of the program, before it has connected to SolidWorks.
+        GetType(Form1).Assembly.GetType("Wartungstool.Allgemeine_Einstellungen").GetField("swapp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Nothing)
         Allgemeine_Einstellungen.Einstellungzurücksetzen()
         Assert.Equal("7 7 7 -1 0 -1 0", Stand())
     End Sub
