@@ -302,7 +302,6 @@ Partial Class _BG_Struktur
         ' Hauptkategorie "Schrauben" and Unterkategorie "M6".
         If filepath Like Form1.c_Kaufteilpfad & "*" Then
             kaufteil = True
-            Dim pfad As String = filepath.Replace(Form1.c_Kaufteilpfad, "")
 
             addkategorie(filepath)
         End If
@@ -310,7 +309,6 @@ Partial Class _BG_Struktur
     End Function
 
     Private Sub addkategorie(filepath As String)
-        Dim Kategorieerg As Boolean = False
         Dim match As Boolean = False
         Dim tbl As DataTable = Form1._BG_Struktur.Typ
         If filepath Like Form1.c_Kaufteilpfad & "*" Then
@@ -322,7 +320,7 @@ Partial Class _BG_Struktur
             ' With an empty Typ table there is nothing to match, so the pair is added directly.
             If tbl.Rows.Count - 1 < 0 Then
 
-                tbl.Rows.Add(temp(0).ToString, temp(1).ToString)
+                tbl.Rows.Add(temp(0), temp(1))
             Else
 
 
@@ -361,9 +359,6 @@ Partial Class _BG_Struktur
     ''' parts.
     ''' </summary>
     Function addhauprkategorie(filepath As String) As String
-        Dim Kategorieerg As Boolean = False
-        Dim match As Boolean = False
-        Dim tbl As DataTable = Form1._BG_Struktur.Typ
         If filepath Like Form1.c_Kaufteilpfad & "*" Then
             Dim pfad As String = filepath.Replace(Form1.c_Kaufteilpfad, "")
 
@@ -373,9 +368,6 @@ Partial Class _BG_Struktur
     End Function
 
     Function addUnterkategorie(filepath As String) As String
-        Dim Kategorieerg As Boolean = False
-        Dim match As Boolean = False
-        Dim tbl As DataTable = Form1._BG_Struktur.Typ
         If filepath Like Form1.c_Kaufteilpfad & "*" Then
             Dim pfad As String = filepath.Replace(Form1.c_Kaufteilpfad, "")
 

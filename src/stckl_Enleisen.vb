@@ -96,9 +96,7 @@ Module stckl_Enleisen
         feature = part.FirstFeature
         swmodel = swApp.ActiveDoc
 
-        Dim a, d As Object
-        Dim adocname As String = Nothing
-        Dim adoct As String = Nothing
+        Dim d As Object
 
         Do While (Not feature Is Nothing)
             ' Members are called late-bound on Object, so their case does not matter and a wrong
@@ -168,14 +166,11 @@ Module stckl_Enleisen
         ' caller then continues with its next feature.
         Try
             Dim a As Object
-            Dim adocname As String = Nothing
-            Dim adoct As String = Nothing
 
 
             Do While (Not subfeature Is Nothing)
 
                 getype01 = subfeature.gettypename2
-                getype01 = getype01
                 Select Case getype01
 
                     Case "Reference"
@@ -244,13 +239,9 @@ Module stckl_Enleisen
         Try
             Dim a As Object
 
-            Dim refarr As System.Windows.Forms.TreeNode
-            Dim refarr2 As System.Windows.Forms.TreeNode
-
             Do While (Not subfeature Is Nothing)
 
                 getype01 = subfeature.gettypename2
-                getype01 = getype01
 
                 Select Case subfeature.GetTypeName2
 
