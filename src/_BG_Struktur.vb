@@ -55,21 +55,21 @@ Partial Class _BG_Struktur
             End If
 
             row.Item("Dateipfad") = swmodel.GetPathName()
-            match = cpm.Get4("CADtitle2_home_language", False, val_name, val_)
+            match = cpm.Get4(c_Bezeichnung_01, False, val_name, val_)
             row.Item("Bezeichnung_01") = val_
-            match = cpm.Get4("CADtitle1_home_language", False, val_name, val_)
+            match = cpm.Get4(c_Bezeichnung_02, False, val_name, val_)
             row.Item("Bezeichnung_02") = val_
-            match = cpm.Get4("Name", False, val_name, val_)
+            match = cpm.Get4(c_Konstrukteur, False, val_name, val_)
             row.Item("Konstrukteur") = val_
-            match = cpm.Get4("Gewicht", False, val_name, val_)
+            match = cpm.Get4(c_Gewicht, False, val_name, val_)
             row.Item("Gewicht") = 0.0
-            match = cpm.Get4("Werkstoff", False, val_name, val_)
+            match = cpm.Get4(c_Material, False, val_name, val_)
             row.Item("Material") = val_
             match = cpm.Get4(c_Oberflächenbehandlung, False, val_name, val_)
             row.Item("Oberflächenbehandlung") = val_
             match = cpm.Get4(c_Version, False, val_name, val_)
             row.Item("Version") = val_
-            match = cpm.Get4("Datum", False, val_name, val_)
+            match = cpm.Get4(c_Freigabeam, False, val_name, val_)
             If val_ = "" Then
                 ' Freigabeam is a Date column, so an empty value gets 01.01.1900 as a placeholder.
                 ' CDate parses with the current culture.
@@ -200,21 +200,21 @@ Partial Class _BG_Struktur
             End If
 
             row.Item("Dateipfad") = swmodel.GetPathName()
-            match = cpm.Get4("CADtitle2_home_language", False, val_name, val_)
+            match = cpm.Get4(c_Bezeichnung_01, False, val_name, val_)
             row.Item("Bezeichnung_01") = val_
-            match = cpm.Get4("CADtitle1_home_language", False, val_name, val_)
+            match = cpm.Get4(c_Bezeichnung_02, False, val_name, val_)
             row.Item("Bezeichnung_02") = val_
-            match = cpm.Get4("Name", False, val_name, val_)
+            match = cpm.Get4(c_Konstrukteur, False, val_name, val_)
             row.Item("Konstrukteur") = val_
-            match = cpm.Get4("Gewicht", False, val_name, val_)
+            match = cpm.Get4(c_Gewicht, False, val_name, val_)
             row.Item("Gewicht") = 0.0
-            match = cpm.Get4("Werkstoff", False, val_name, val_)
+            match = cpm.Get4(c_Material, False, val_name, val_)
             row.Item("Material") = val_
             match = cpm.Get4(c_Oberflächenbehandlung, False, val_name, val_)
             row.Item("Oberflächenbehandlung") = val_
             match = cpm.Get4(c_Version, False, val_name, val_)
             row.Item("Version") = val_
-            match = cpm.Get4("Datum", False, val_name, val_)
+            match = cpm.Get4(c_Freigabeam, False, val_name, val_)
             If val_ = "" Then
                 row.Item("Freigabeam") = CDate("01.01.1900")
             Else
