@@ -61,7 +61,7 @@ Module Testhilfe
         Loop
     End Sub
 
-    ''' <summary>What the jobs reported in red in ListView1.</summary>
+    ''' <summary>What the routines reported in red in ListView1.</summary>
     Function RotGemeldet(form As Form1) As IEnumerable(Of String)
         Return form.ListView1.Items.Cast(Of ListViewItem).Where(Function(i) i.ForeColor = Color.Red).Select(Function(i) i.Text)
     End Function
